@@ -42,11 +42,11 @@ Partial Class MainForm
         '
         'MenuItem_Start
         '
-        Me.MenuItem_Start.Text = ""
+        Me.MenuItem_Start.Text = "开始"
         '
         'MenuItem_Exit
         '
-        Me.MenuItem_Exit.Text = ""
+        Me.MenuItem_Exit.Text = "退出"
         '
         'PictureBox1
         '
