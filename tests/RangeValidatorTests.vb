@@ -13,4 +13,12 @@ Public Class RangeValidatorTests
         Assert.Equal(expected, result)
         Assert.Equal(If(expected, 0, 1), messages.Count)
     End Sub
+
+    <Fact>
+    Sub ValidateRange_AcceptsWholeNumbersInRangeAbove32767()
+        Dim result As Boolean
+        Dim messages = CloseDialogs(Sub() result = App.Validation.RangeValidator.ValidateRange("x", "40000", 30, 50000, True))
+        Assert.True(result)
+        Assert.Empty(messages)
+    End Sub
 End Class

@@ -60,9 +60,9 @@ Public Class CalculatorForm
             ctl = ctl.Parent
         Loop
         If _display.Top >= 130 Then
-            Me.Top = _display.Top - Me.Height + 26 - offsetTop - CType(_display.TopLevelControl, System.Windows.Forms.Form).AutoScrollPosition.X
+            Me.Top = _display.Top - Me.Height + 26 + offsetTop - CType(_display.TopLevelControl, System.Windows.Forms.Form).AutoScrollPosition.Y
         Else
-            Me.Top = _display.Top + _display.Height + 26 + offsetTop - CType(_display.TopLevelControl, System.Windows.Forms.Form).AutoScrollPosition.X
+            Me.Top = _display.Top + _display.Height + 26 + offsetTop - CType(_display.TopLevelControl, System.Windows.Forms.Form).AutoScrollPosition.Y
         End If
         Me.Left = _display.Left + offsetLeft
     End Sub

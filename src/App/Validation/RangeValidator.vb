@@ -36,8 +36,8 @@ Namespace App.Validation
                         Return False
                     End If
                     Try
-                        Dim MyValueInteger As Int16
-                        MyValueInteger = Convert.ToInt16(MyValue)
+                        Dim MyValueInteger As Int64
+                        MyValueInteger = Convert.ToInt64(MyValue)
                         If MyValueInteger < MinNumber Or MyValueInteger > MaxNumber Then
                             MessageBox.Show(TextHelpers.DecodeBase64Text("94vobA9hOgA=") & TBoxName & TextHelpers.DecodeBase64Text("") & CStr(Int(MinNumber)) & TextHelpers.DecodeBase64Text("MFI=") & CStr(Int(MaxNumber)), TextHelpers.DecodeBase64Text("0GM6eQ=="), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                             Return False
