@@ -2,20 +2,20 @@ Imports Calculator
 
 Namespace App.Validation
     Public Class RangeValidator
-        Shared Sub BindTextBox(ByVal TBOX As TextBox, Optional ByVal chzfcomment As String = "")
-            Dim mycontrol As CalculatorForm
-            mycontrol = New CalculatorForm()
-            mycontrol.Height = 114
-            If chzfcomment = "" Then
+        Shared Sub BindTextBox(ByVal TBOX As TextBox, Optional ByVal caption As String = "")
+            Dim keypad As CalculatorForm
+            keypad = New CalculatorForm()
+            keypad.Height = 114
+            If caption = "" Then
 
             Else
-                mycontrol.Text = chzfcomment
+                keypad.Text = caption
             End If
-            mycontrol._display = TBOX
-            mycontrol.SetUpForm()
+            keypad._display = TBOX
+            keypad.SetUpForm()
         End Sub
 
-        Shared Function ValidateRange(ByVal TBoxName As String, ByVal TBoxText As String, ByVal MinNumber As Decimal, ByVal MaxNumber As Decimal, Optional ByVal IsDecimal As Boolean = False) As Boolean
+        Shared Function ValidateRange(ByVal TBoxName As String, ByVal TBoxText As String, ByVal MinNumber As Decimal, ByVal MaxNumber As Decimal, Optional ByVal IsInteger As Boolean = False) As Boolean
 
             If TBoxText.Trim() = "" Then
                 MessageBox.Show(TextHelpers.DecodeBase64Text("94vobA9hOgA=") & TBoxName & TextHelpers.DecodeBase64Text("DU79gDpOenohAA=="), TextHelpers.DecodeBase64Text("0GM6eQ=="), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
@@ -30,7 +30,7 @@ Namespace App.Validation
             Try
                 Dim MyValue As Decimal
                 MyValue = CDec(TBoxText.Trim())
-                If IsDecimal = True Then
+                If IsInteger = True Then
                     If MyValue.ToString().IndexOf(TextHelpers.DecodeBase64Text("LgA=")) <> -1 Then
                         MessageBox.Show(TextHelpers.DecodeBase64Text("94vobA9hOgA=") & TBoxName & TextHelpers.DecodeBase64Text("k49lUQ1O/YAFUytUD1xwZSEA"), TextHelpers.DecodeBase64Text("0GM6eQ=="), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, MessageBoxDefaultButton.Button1)
                         Return False
