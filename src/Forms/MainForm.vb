@@ -2,9 +2,9 @@ Namespace Forms
 Public Class MainForm
 
     Private Sub MenuItem_Start_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem_Start.Click
-        Dim M As New BodyFatCalculator.BodyFatForm
-        M.ShowDialog()
-        M.Dispose()
+        Dim dialog As New BodyFatCalculator.BodyFatForm
+        dialog.ShowDialog()
+        dialog.Dispose()
     End Sub
 
     Private Sub MenuItem_Exit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem_Exit.Click
